@@ -1,5 +1,7 @@
 Partial Public Class MainForm
 
+    Private DBclass As New DBrfm
+
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -1,6 +1,7 @@
 Imports RetroFootballManager.DataSetUtil
 
 Public Class MainFormTests
+    Inherits FreshDatabase
 
     <Fact>
     Public Sub MainWindowHasItsMenusAndButtonsAndExitClosesIt()
