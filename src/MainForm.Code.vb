@@ -8,7 +8,7 @@ Partial Public Class MainForm
     Public Shared stLeagueCupRound, stLeagueCupDrawing, stLeagueCup2ndGame As Integer
     Public Shared LeagueCupRoundName As String
 
-    Private LeagueCup As Cups
+    Friend LeagueCup As Cups
     Private ReadOnly rand As New Random
 
     Public Sub New()
