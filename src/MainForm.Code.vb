@@ -18,7 +18,8 @@ Partial Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim settings As DataSet.SettingsDataTable = DBclass.SettingsAdapter.GetData()
         Dim first As DataSet.SettingsRow = settings(0)
-        Dim second As DataSet.SettingsRow = settings.First(Function(s) s.IDLeague = DBclass.LeagueGetIDNLeague(first.IDLeague))
+        Dim idNLeague As Integer = DBclass.LeagueGetIDNLeague(first.IDLeague)
+        Dim second As DataSet.SettingsRow = settings.First(Function(s) s.IDLeague = idNLeague)
         NewGame.vlSettings = first.vlSettings
         stvlNSettings = second.vlSettings
         stNrTeams = first.NrTeams

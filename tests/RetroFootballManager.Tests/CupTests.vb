@@ -61,8 +61,9 @@ Public Class CupTests
         Dim left As Integer() = ActiveTeams()
         Assert.Equal(16, left.Length)
         Assert.Equal(left, form.LeagueCup.LeagueCupTeams.Cast(Of Integer)().OrderBy(Function(t) t))
+        Dim returnLegs = Games(1, 3)
         For Each firstLeg In Games(1, 2)
-            Dim returnLeg = Games(1, 3).Single(Function(g) g.IDTeamHome = firstLeg.IDTeamAway)
+            Dim returnLeg = returnLegs.Single(Function(g) g.IDTeamHome = firstLeg.IDTeamAway)
             Dim goalsHome As Long = firstLeg.GoalsHome + returnLeg.GoalsAway, goalsAway As Long = firstLeg.GoalsAway + returnLeg.GoalsHome
             Dim homeIn As Boolean = left.Contains(CInt(firstLeg.IDTeamHome))
             Assert.NotEqual(homeIn, left.Contains(CInt(firstLeg.IDTeamAway)))
