@@ -89,8 +89,7 @@ Public Class Cups
     End Property
 
     ''' <summary>
-    ''' Same ranges as ZbytekCup, but the surplus stays local, so only the round count changes. For
-    ''' 2 or 3 teams the surplus stays 0, which gives one round.
+    ''' Same ranges as ZbytekCup, but the surplus stays local, so only the round count changes.
     ''' </summary>
     Public Sub LeagueCupNrRoundsSet(ByVal nrTeams As Integer)
 
@@ -113,6 +112,7 @@ Public Class Cups
             LeagueCupZbytek = nrTeams - 4
         ElseIf ((nrTeams / 2) >= 1 And (nrTeams / 2) < 2) Then
             _LeagueCupNrRounds = 1
+            LeagueCupZbytek = nrTeams - 2
         Else
             _LeagueCupNrRounds = -1
         End If
@@ -199,8 +199,8 @@ Public Class Cups
         Dim poriziHostem As Integer = Nothing
         For cycle = 0 To _LeagueCupZbytek - 1
 
-            poriziNS = rand.Next(LeagueCupTemp.Count - 1)
-            poriziHostem = rand.Next(LeagueCupZbytekTeams.Count - 1)
+            poriziNS = rand.Next(LeagueCupTemp.Count)
+            poriziHostem = rand.Next(LeagueCupZbytekTeams.Count)
 
             Dim LeagueCupManagerH As String = ""
             Dim LeagueCupTeamH As String = ""
@@ -264,8 +264,8 @@ Public Class Cups
         For cycle = 0 To CInt(Math.Ceiling(_LeagueCupTeams.Count / 2)) - 1
 
 
-            poriziNS = rand.Next(LeagueCupTemp.Count - 1)
-            poriziHostem = rand.Next(LeagueCupZbytekTeams.Count - 1)
+            poriziNS = rand.Next(LeagueCupTemp.Count)
+            poriziHostem = rand.Next(LeagueCupZbytekTeams.Count)
 
             Dim LeagueCupManagerH As String = ""
             Dim LeagueCupTeamH As String = ""

@@ -114,6 +114,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlSettings"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -128,6 +129,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ShortName"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -141,6 +143,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "FullName"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -154,6 +157,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlCups"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -234,6 +238,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlSettings"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -248,6 +253,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ShortName"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -261,6 +267,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "FullName"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -274,6 +281,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlCups"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()

@@ -134,6 +134,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlActive"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -148,6 +149,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "nrRounds"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -305,6 +307,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "vlActive"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -319,6 +322,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "nrRounds"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()

@@ -171,6 +171,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "MatchPLayed"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -185,6 +186,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Wins"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -199,6 +201,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Draws"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -213,6 +216,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Loses"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -227,6 +231,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "GoalsFor"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -241,6 +246,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "GoalsAgainst"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -255,6 +261,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Score"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -269,6 +276,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Points"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -283,6 +291,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "LeagueReputation"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -297,6 +306,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Streak"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -543,6 +553,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "MatchPLayed"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -557,6 +568,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Wins"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -571,6 +583,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Draws"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -585,6 +598,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Loses"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -599,6 +613,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "GoalsFor"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -613,6 +628,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "GoalsAgainst"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -627,6 +643,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Score"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -641,6 +658,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Points"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -655,6 +673,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "LeagueReputation"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()
@@ -669,6 +688,7 @@ Namespace DataSetTableAdapters
             _param.DbType = System.Data.DbType.Int32
             _param.DbType = System.Data.DbType.Int32
             _param.SourceColumn = "Streak"
+            _param.SourceColumnNullMapping = True
             _param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(_param)
             _param = New System.Data.SQLite.SQLiteParameter()

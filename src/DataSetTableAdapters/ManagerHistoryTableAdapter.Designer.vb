@@ -204,6 +204,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "MatchPLayed"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -218,6 +219,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Wins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -232,6 +234,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Draws"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -246,6 +249,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Losts"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -260,6 +264,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "GoalsFor"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -274,6 +279,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "GoalsAgainst"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -288,6 +294,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Score"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -302,6 +309,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Points"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -316,6 +324,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Reputation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -337,6 +346,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "LeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -351,6 +361,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "League2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -365,6 +376,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "CupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -379,6 +391,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Cup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -393,6 +406,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "CupWins2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -407,6 +421,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Cup2nd2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -421,6 +436,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "SuperCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -435,6 +451,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "SuperCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -449,6 +466,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ChampLeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -463,6 +481,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ChampLeague2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -477,6 +496,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroLeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -491,6 +511,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroLeague2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -505,6 +526,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "WorldCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -519,6 +541,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "WorldCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -533,6 +556,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -547,6 +571,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1037,6 +1062,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "MatchPLayed"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1051,6 +1077,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Wins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1065,6 +1092,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Draws"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1079,6 +1107,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Losts"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1093,6 +1122,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "GoalsFor"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1107,6 +1137,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "GoalsAgainst"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1121,6 +1152,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Score"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1135,6 +1167,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Points"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1149,6 +1182,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Reputation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1170,6 +1204,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "LeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1184,6 +1219,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "League2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1198,6 +1234,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "CupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1212,6 +1249,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Cup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1226,6 +1264,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "CupWins2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1240,6 +1279,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "Cup2nd2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1254,6 +1294,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "SuperCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1268,6 +1309,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "SuperCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1282,6 +1324,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ChampLeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1296,6 +1339,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ChampLeague2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1310,6 +1354,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroLeagueWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1324,6 +1369,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroLeague2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1338,6 +1384,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "WorldCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1352,6 +1399,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "WorldCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1366,6 +1414,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroCupWins"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1380,6 +1429,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "EuroCup2nd"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()

@@ -129,6 +129,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "IDTeam"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -143,6 +144,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ManagerReputation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -237,6 +239,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "IDTeam"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -251,6 +254,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
             param.SourceColumn = "ManagerReputation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()

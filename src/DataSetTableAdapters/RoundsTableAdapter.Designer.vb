@@ -144,6 +144,7 @@ Namespace DataSetTableAdapters
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
             param.SourceColumn = "GoalsHome"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
@@ -158,6 +159,7 @@ Namespace DataSetTableAdapters
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
             param.SourceColumn = "GoalsAway"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
@@ -335,6 +337,7 @@ Namespace DataSetTableAdapters
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
             param.SourceColumn = "GoalsHome"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
@@ -349,6 +352,7 @@ Namespace DataSetTableAdapters
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
             param.SourceColumn = "GoalsAway"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()

@@ -180,6 +180,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "vlSchedule"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -194,6 +195,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "IDYear"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -208,6 +210,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "IDLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -229,6 +232,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "NrTeams"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -243,6 +247,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LastRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -257,6 +262,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "NextRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -271,6 +277,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toChampionsLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -285,6 +292,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toChampionsLeaguequalifiers"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -299,6 +307,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toEuropaLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -313,6 +322,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toRelegation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -327,6 +337,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toRelegationplayoff"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -341,6 +352,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toPromotion"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -355,6 +367,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toPromotionplayoff"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -369,6 +382,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "SeasonGoals"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -383,6 +397,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S1"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -397,6 +412,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -411,6 +427,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S3"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -425,6 +442,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S4"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -439,6 +457,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S5"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -453,6 +472,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S6"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -467,6 +487,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S7"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -481,6 +502,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S8"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -495,6 +517,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "vlLeagueCup"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -509,6 +532,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCupRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -523,6 +547,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCupDrawing"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -537,6 +562,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCup2ndGame"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -977,6 +1003,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "vlSchedule"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -991,6 +1018,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "IDYear"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1005,6 +1033,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "IDLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1026,6 +1055,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "NrTeams"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1040,6 +1070,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LastRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1054,6 +1085,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "NextRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1068,6 +1100,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toChampionsLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1082,6 +1115,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toChampionsLeaguequalifiers"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1096,6 +1130,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toEuropaLeague"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1110,6 +1145,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toRelegation"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1124,6 +1160,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toRelegationplayoff"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1138,6 +1175,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toPromotion"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1152,6 +1190,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "toPromotionplayoff"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1166,6 +1205,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "SeasonGoals"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1180,6 +1220,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S1"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1194,6 +1235,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S2"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1208,6 +1250,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S3"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1222,6 +1265,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S4"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1236,6 +1280,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S5"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1250,6 +1295,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S6"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1264,6 +1310,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S7"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1278,6 +1325,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "S8"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1292,6 +1340,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "vlLeagueCup"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1306,6 +1355,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCupRound"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1320,6 +1370,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCupDrawing"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1334,6 +1385,7 @@ Namespace DataSetTableAdapters
             param.DbType = Global.System.Data.DbType.[Int32]
             param.DbType = Global.System.Data.DbType.[Int32]
             param.SourceColumn = "LeagueCup2ndGame"
+            param.SourceColumnNullMapping = True
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()

@@ -87,6 +87,31 @@ Public Class CupTests
         Assert.Empty(Games(2, 2))
     End Sub
 
+    <Fact>
+    Public Sub DrawsCanPairEachPoolsLastTeamFirst()
+        Start()
+        Dim cup As New Cups()
+        For Each qualifying As Boolean In {True, False}
+            ' Four teams: the qualifying draw's pools are 1, 2 and 3, 4; a round's are 4, 3 and 2, 1.
+            Dim lastTeams As Integer() = If(qualifying, {2, 4}, {1, 3})
+            Dim drawn As Boolean = False, attempts As Integer = 0
+            Do
+                attempts += 1
+                MainForm.stLeagueCupRound += 1
+                cup.LeagueCupTeams = New ArrayList({1, 2, 3, 4})
+                If qualifying Then
+                    cup.LeagueCupZbytek = 2
+                    cup.LeagueCupQalifyingRoundDraw(NewGame.vlSettings, MainForm.stIDYear)
+                Else
+                    cup.LeagueCupRoundDraw(NewGame.vlSettings, MainForm.stIDYear)
+                End If
+                Dim first As DataSet.RoundsRow = Games(MainForm.stLeagueCupRound, 2).First()
+                drawn = lastTeams.Contains(CInt(first.IDTeamHome)) OrElse lastTeams.Contains(CInt(first.IDTeamAway))
+            Loop Until drawn OrElse attempts = 8
+            Assert.True(drawn)
+        Next
+    End Sub
+
     <Theory>
     <InlineData(1, -1, -1, "kept")>
     <InlineData(2, 1, 0, "Final Round")>
@@ -111,7 +136,7 @@ Public Class CupTests
     <Theory>
     <InlineData(1, -1)>
     <InlineData(2, 1)>
-    <InlineData(3, 1)>
+    <InlineData(3, 2)>
     <InlineData(5, 3)>
     <InlineData(16, 4)>
     <InlineData(20, 5)>

@@ -28,6 +28,32 @@ Public Class DataTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub EachAdapterSavesATablesChangesToRowsWhoseNullableValuesWereNull()
+        Dim db As New DBrfm()
+        For Each adapter As Object In {db.CupsAdapter, db.CupsTeamsAdapter, db.LeagueTableAdapter, db.ManagerHistoryAdapter, db.ManagerAdapter,
+                                      db.ReputationsAdapter, db.RoundsAdapter, db.ScheduleAdapter, db.SettingsAdapter, db.TeamsAdapter}
+            Dim table As DataTable = adapter.GetData()
+            Dim before As Integer = table.Rows.Count
+            For Each value As Integer In {7, 9}
+                Dim row As DataRow = table.NewRow()
+                For Each column As DataColumn In table.Columns
+                    If Not column.AllowDBNull AndAlso Not column.AutoIncrement Then row(column) = If(column.DataType Is GetType(String), "v" & value, CObj(value))
+                Next
+                table.Rows.Add(row)
+            Next
+            Assert.Equal(2, adapter.Update(table))
+
+            table = adapter.GetData()
+            SetValues(table.Rows(before), 8)
+            table.Rows(before + 1).Delete()
+            Assert.Equal(2, adapter.Update(table))
+            table = adapter.GetData()
+            Assert.Equal(before + 1, table.Rows.Count)
+            AssertValues(table.Rows(before), 8)
+        Next
+    End Sub
+
     ''' <summary>Calls the adapter's own Insert, Update or Delete with the row's values, and its original values for the Original_ arguments.</summary>
     Private Shared Function Run(ByVal adapter As Object, ByVal name As String, ByVal row As DataRow) As Integer
         Dim method = adapter.GetType().GetMethods().Where(Function(m) m.Name = name).OrderBy(Function(m) m.GetParameters().Length).Last()
