@@ -7,8 +7,7 @@ Public Class DataTests
     Public Sub EachAdapterInsertsReadsUpdatesAndDeletesARow()
         Dim db As New DBrfm()
         Assert.True(IO.File.Exists(DBrfm.DatabasePath))
-        For Each adapter As Object In {db.CupsAdapter, db.CupsTeamsAdapter, db.LeagueTableAdapter, db.ManagerHistoryAdapter, db.ManagerAdapter,
-                                      db.ReputationsAdapter, db.RoundsAdapter, db.ScheduleAdapter, db.SettingsAdapter, db.TeamsAdapter}
+        For Each adapter As Object In Adapters(db)
             Dim table As DataTable = adapter.GetData()
             Dim before As Integer = table.Rows.Count
             Dim row As DataRow = table.NewRow()
@@ -31,8 +30,7 @@ Public Class DataTests
     <Fact>
     Public Sub EachAdapterSavesATablesChangesToRowsWhoseNullableValuesWereNull()
         Dim db As New DBrfm()
-        For Each adapter As Object In {db.CupsAdapter, db.CupsTeamsAdapter, db.LeagueTableAdapter, db.ManagerHistoryAdapter, db.ManagerAdapter,
-                                      db.ReputationsAdapter, db.RoundsAdapter, db.ScheduleAdapter, db.SettingsAdapter, db.TeamsAdapter}
+        For Each adapter As Object In Adapters(db)
             Dim table As DataTable = adapter.GetData()
             Dim before As Integer = table.Rows.Count
             For Each value As Integer In {7, 9}
@@ -53,6 +51,11 @@ Public Class DataTests
             AssertValues(table.Rows(before), 8)
         Next
     End Sub
+
+    Private Shared Function Adapters(ByVal db As DBrfm) As Object()
+        Return {db.CupsAdapter, db.CupsTeamsAdapter, db.LeagueTableAdapter, db.ManagerHistoryAdapter, db.ManagerAdapter,
+                db.ReputationsAdapter, db.RoundsAdapter, db.ScheduleAdapter, db.SettingsAdapter, db.TeamsAdapter}
+    End Function
 
     ''' <summary>Calls the adapter's own Insert, Update or Delete with the row's values, and its original values for the Original_ arguments.</summary>
     Private Shared Function Run(ByVal adapter As Object, ByVal name As String, ByVal row As DataRow) As Integer
