@@ -7,10 +7,7 @@ Partial Public Class MainForm
     Friend WithEvents ManilaButtonEndSeason As MichyPrima.ManilaDotNetSDK.ManilaButton
     Friend WithEvents mainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuItemManagers As System.Windows.Forms.MenuItem
-    ''' <summary>
-    ''' Carries the "Manager History" caption.
-    ''' </summary>
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemManagerHistory As System.Windows.Forms.MenuItem
     ''' <summary>
     ''' Activate Manager, Resign and Retire start disabled.
     ''' </summary>
@@ -22,10 +19,7 @@ Partial Public Class MainForm
     Friend WithEvents MenuItemMenu As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemRounds As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemReputations As System.Windows.Forms.MenuItem
-    ''' <summary>
-    ''' Carries the "Hall Of Fame" caption.
-    ''' </summary>
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemHallOfFame As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemSettings As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemAbout As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemEndGame As System.Windows.Forms.MenuItem
@@ -34,10 +28,7 @@ Partial Public Class MainForm
     Friend WithEvents ManilaBLeagueTable As MichyPrima.ManilaDotNetSDK.ManilaButton
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents TextBoxHeader1 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Captioned LeagueCupList and starts hidden.
-    ''' </summary>
-    Friend WithEvents ManilaButton1 As MichyPrima.ManilaDotNetSDK.ManilaButton
+    Friend WithEvents ManilaButtonLeagueCupList As MichyPrima.ManilaDotNetSDK.ManilaButton
     Friend WithEvents ManilaButtonMHist As MichyPrima.ManilaDotNetSDK.ManilaButton
     Friend WithEvents ManilaButtonActivateManager As MichyPrima.ManilaDotNetSDK.ManilaButton
     Friend WithEvents ManilaButtonAddManager As MichyPrima.ManilaDotNetSDK.ManilaButton
@@ -72,7 +63,7 @@ Partial Public Class MainForm
         Me.ManilaButtonEndSeason = New MichyPrima.ManilaDotNetSDK.ManilaButton()
         Me.mainMenu1 = New System.Windows.Forms.MainMenu()
         Me.MenuItemManagers = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.MenuItemManagerHistory = New System.Windows.Forms.MenuItem()
         Me.MenuItemActivateM = New System.Windows.Forms.MenuItem()
         Me.MenuAddManager = New System.Windows.Forms.MenuItem()
         Me.MenuItemSave = New System.Windows.Forms.MenuItem()
@@ -81,7 +72,7 @@ Partial Public Class MainForm
         Me.MenuItemMenu = New System.Windows.Forms.MenuItem()
         Me.MenuItemRounds = New System.Windows.Forms.MenuItem()
         Me.MenuItemReputations = New System.Windows.Forms.MenuItem()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.MenuItemHallOfFame = New System.Windows.Forms.MenuItem()
         Me.MenuItemSettings = New System.Windows.Forms.MenuItem()
         Me.MenuItemAbout = New System.Windows.Forms.MenuItem()
         Me.MenuItemEndGame = New System.Windows.Forms.MenuItem()
@@ -90,7 +81,7 @@ Partial Public Class MainForm
         Me.ManilaBLeagueTable = New MichyPrima.ManilaDotNetSDK.ManilaButton()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.TextBoxHeader1 = New System.Windows.Forms.TextBox()
-        Me.ManilaButton1 = New MichyPrima.ManilaDotNetSDK.ManilaButton()
+        Me.ManilaButtonLeagueCupList = New MichyPrima.ManilaDotNetSDK.ManilaButton()
         Me.ManilaButtonMHist = New MichyPrima.ManilaDotNetSDK.ManilaButton()
         Me.ManilaButtonActivateManager = New MichyPrima.ManilaDotNetSDK.ManilaButton()
         Me.ManilaButtonAddManager = New MichyPrima.ManilaDotNetSDK.ManilaButton()
@@ -129,7 +120,7 @@ Partial Public Class MainForm
         '
         'MenuItemManagers
         '
-        Me.MenuItemManagers.MenuItems.Add(Me.MenuItem2)
+        Me.MenuItemManagers.MenuItems.Add(Me.MenuItemManagerHistory)
         Me.MenuItemManagers.MenuItems.Add(Me.MenuItemActivateM)
         Me.MenuItemManagers.MenuItems.Add(Me.MenuAddManager)
         Me.MenuItemManagers.MenuItems.Add(Me.MenuItemSave)
@@ -137,9 +128,9 @@ Partial Public Class MainForm
         Me.MenuItemManagers.MenuItems.Add(Me.MenuItemRetire)
         Me.MenuItemManagers.Text = "Managers"
         '
-        'MenuItem2
+        'MenuItemManagerHistory
         '
-        Me.MenuItem2.Text = "Manager History"
+        Me.MenuItemManagerHistory.Text = "Manager History"
         '
         'MenuItemActivateM
         '
@@ -168,7 +159,7 @@ Partial Public Class MainForm
         '
         Me.MenuItemMenu.MenuItems.Add(Me.MenuItemRounds)
         Me.MenuItemMenu.MenuItems.Add(Me.MenuItemReputations)
-        Me.MenuItemMenu.MenuItems.Add(Me.MenuItem1)
+        Me.MenuItemMenu.MenuItems.Add(Me.MenuItemHallOfFame)
         Me.MenuItemMenu.MenuItems.Add(Me.MenuItemSettings)
         Me.MenuItemMenu.MenuItems.Add(Me.MenuItemAbout)
         Me.MenuItemMenu.MenuItems.Add(Me.MenuItemEndGame)
@@ -183,9 +174,9 @@ Partial Public Class MainForm
         '
         Me.MenuItemReputations.Text = "Reputations"
         '
-        'MenuItem1
+        'MenuItemHallOfFame
         '
-        Me.MenuItem1.Text = "Hall Of Fame"
+        Me.MenuItemHallOfFame.Text = "Hall Of Fame"
         '
         'MenuItemSettings
         '
@@ -223,7 +214,7 @@ Partial Public Class MainForm
         '
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.Panel1.Controls.Add(Me.TextBoxHeader1)
-        Me.Panel1.Controls.Add(Me.ManilaButton1)
+        Me.Panel1.Controls.Add(Me.ManilaButtonLeagueCupList)
         Me.Panel1.Controls.Add(Me.ManilaButtonMHist)
         Me.Panel1.Controls.Add(Me.ManilaButtonActivateManager)
         Me.Panel1.Controls.Add(Me.ManilaButtonAddManager)
@@ -258,14 +249,14 @@ Partial Public Class MainForm
         Me.TextBoxHeader1.TabIndex = 33
         Me.TextBoxHeader1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'ManilaButton1
+        'ManilaButtonLeagueCupList
         '
-        Me.ManilaButton1.Location = New System.Drawing.Point(354, 304)
-        Me.ManilaButton1.Name = "ManilaButton1"
-        Me.ManilaButton1.Size = New System.Drawing.Size(120, 54)
-        Me.ManilaButton1.TabIndex = 32
-        Me.ManilaButton1.Text = "LeagueCupList"
-        Me.ManilaButton1.Visible = False
+        Me.ManilaButtonLeagueCupList.Location = New System.Drawing.Point(354, 304)
+        Me.ManilaButtonLeagueCupList.Name = "ManilaButtonLeagueCupList"
+        Me.ManilaButtonLeagueCupList.Size = New System.Drawing.Size(120, 54)
+        Me.ManilaButtonLeagueCupList.TabIndex = 32
+        Me.ManilaButtonLeagueCupList.Text = "LeagueCupList"
+        Me.ManilaButtonLeagueCupList.Visible = False
         '
         'ManilaButtonMHist
         '
