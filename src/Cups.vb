@@ -20,10 +20,7 @@ Public Class Cups
 
     Private Function NrTeamsL12() As Integer
 
-        Dim L1cup As Integer = MainForm.stNrTeams
-        Dim L2cup As Integer = MainForm.stNrNTeams
-
-        NrTeamsL12 = L1cup + L2cup
+        NrTeamsL12 = MainForm.stNrTeams + MainForm.stNrNTeams
 
     End Function
 
@@ -294,11 +291,11 @@ Public Class Cups
 
     End Sub
 
-        ''' <summary>
-        ''' Takes the IDs of teams that lost; each is deactivated in the database and removed from
-        ''' the in-memory list.
-        ''' </summary>
-        Public Sub LeagueCupRoundEnd(ByVal nepostupujici As ArrayList)
+    ''' <summary>
+    ''' Takes the IDs of teams that lost; each is deactivated in the database and removed from
+    ''' the in-memory list.
+    ''' </summary>
+    Public Sub LeagueCupRoundEnd(ByVal nepostupujici As ArrayList)
 
         Dim cycle2, index As Integer
 
